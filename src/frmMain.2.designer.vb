@@ -1,0 +1,65 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents Tab_Shock As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_EFFDR As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Waveform_HalfSine As System.Windows.Forms.RadioButton
+    Friend WithEvents Waveform_Square As System.Windows.Forms.RadioButton
+    Friend WithEvents Waveform_Sawtooth As System.Windows.Forms.RadioButton
+    Friend WithEvents Option_Shock_A As System.Windows.Forms.RadioButton
+    Friend WithEvents LBL_Shock_V As System.Windows.Forms.Label
+    Friend WithEvents LBL_Shock_D As System.Windows.Forms.Label
+    Friend WithEvents LBL_Shock_A As System.Windows.Forms.Label
+    Friend WithEvents TB_Shock_V As System.Windows.Forms.TextBox
+    Friend WithEvents TB_Shock_D As System.Windows.Forms.TextBox
+    Friend WithEvents TB_Shock_A As System.Windows.Forms.TextBox
+    Friend WithEvents Option_Shock_V As System.Windows.Forms.RadioButton
+    Friend WithEvents Option_Shock_D As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton5 As System.Windows.Forms.RadioButton
+    Friend WithEvents ComboBox4 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox5 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox6 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton6 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton7 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton8 As System.Windows.Forms.RadioButton
+    Friend WithEvents TB_EFFDR_HtMin As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_EFFDR_Main As System.Windows.Forms.Label
+    Friend WithEvents Lbl_EFFDR_EHi As System.Windows.Forms.Label
+    Friend WithEvents Lbl_EFFDR_ELo As System.Windows.Forms.Label
+    Friend WithEvents Lbl_EFFDR_COR As System.Windows.Forms.Label
+    Friend WithEvents Lbl_EFFDR_V As System.Windows.Forms.Label
+    Friend WithEvents TB_EFFDR_V As System.Windows.Forms.TextBox
+    Friend WithEvents TB_EFFDR_HtMax As System.Windows.Forms.TextBox
+    Friend WithEvents TB_EFFDR_HtHi As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_EFFDR_E3 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_EFFDR_E0 As System.Windows.Forms.Label
+    Friend WithEvents TB_EFFDR_HtLo As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_EFFDR_Reasonable As System.Windows.Forms.Label
+    Friend WithEvents NUD_EFFDR_EHi As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUD_EFFDR_ELo As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Tab_Drop As System.Windows.Forms.TabPage
+    Friend WithEvents Option_Drop_DH As System.Windows.Forms.RadioButton
+    Friend WithEvents Lbl_Drop_DH As System.Windows.Forms.Label
+    Friend WithEvents TB_Drop_DH As System.Windows.Forms.TextBox
+    Friend WithEvents Option_Drop_D As System.Windows.Forms.RadioButton
+    Friend WithEvents Lbl_Drop_D As System.Windows.Forms.Label
+    Friend WithEvents TB_Drop_D As System.Windows.Forms.TextBox
+    Friend WithEvents Option_Drop_A As System.Windows.Forms.RadioButton
+    Friend WithEvents Lbl_Drop_A As System.Windows.Forms.Label
+    Friend WithEvents TB_Drop_A As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents TB_Drop_Time As System.Windows.Forms.TextBox
+    Friend WithEvents TB_Drop_Vmax As System.Windows.Forms.TextBox
+
+End Class
