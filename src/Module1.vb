@@ -1,10 +1,10 @@
 Module Module1
 
     ''' <summary>
-    ''' Main has an empty body, so calling it returns at once without opening a form.
+    ''' Main opens the main form and runs until it is closed.
     ''' </summary>
     Public Sub Main()
-
+        Application.Run(New frmMain())
     End Sub
 
 End Module
