@@ -383,15 +383,18 @@ Partial Public Class frmMain
     End Sub
     ''' <summary>
     ''' Stored values stay in internal units, so a unit change needs only a redisplay. ForceAll
-    ''' rewrites the focused box in the new unit too.
+    ''' rewrites the focused box in the new unit too. The Compute routines are kept out meanwhile,
+    ''' as the boxes that are not yet rewritten still hold numbers in the old unit.
     ''' </summary>
     Private Sub DisplayAll()
+        FormIsLoaded = False
         Display_Shock(True)
         Display_EFFDR(True)
         Display_Drop(True)
         Display_Vib(True)
         Display_Compression(True)
         Display_Temperature(True)
+        FormIsLoaded = True
     End Sub
     '=========================================================================
     ' Unit selection
