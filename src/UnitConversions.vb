@@ -11,7 +11,7 @@ Namespace Global.SaverXUnitConverstions
         Public Class Unit
             Public Label As String
             Public Constant As Double
-            ' Added after the Constant, for temperatures only: unit = internal * Constant + Offset.
+            ' Temperatures only: a value in this unit is the internal value * Constant + Offset.
             Public Offset As Double
 
             Public Sub New(ByVal Label As String, ByVal Constant As Double, Optional ByVal Offset As Double = 0)
@@ -38,14 +38,13 @@ Namespace Global.SaverXUnitConverstions
         ' Acceleration due to gravity in in/s², as frmMain has it.
         Private Const G As Double = 386.088
 
-        ''' <summary>The unit now chosen in each category; each starts at its internal unit.</summary>
+        ''' <summary>The unit now chosen in each category; each starts at its first.</summary>
         Public Units(12) As Unit
 
         Public Sub New()
             For c As Integer = 0 To 12
                 If Catalog(c) IsNot Nothing Then Units(c) = Catalog(c)(0)
             Next
-            Units(6) = Catalog(6)(1)
         End Sub
 
         Public Sub SetUnit(ByVal Category As Integer, ByVal Index As Integer)
