@@ -24,6 +24,13 @@ Public Class FrmMainTests
         Return e.Handled
     End Function
 
+    ' ECT 32 pounds per inch, perimeter 48 in and board thickness 0.16 in.
+    Private Sub EnterTheBoxExample()
+        F.TB_Comp_ECT.Text = "32"
+        F.TB_Comp_BP.Text = "48"
+        F.TB_Comp_BT.Text = "0.16"
+    End Sub
+
     <Fact>
     Public Sub Load_FillsTheListsAndZeroesTheBoxes_AndExitCloses()
         Assert.Equal(4, F.DDL_Vib_A.Items.Count)
@@ -144,9 +151,7 @@ Public Class FrmMainTests
 
     <Fact>
     Public Sub Compression_BothFormulas()
-        F.TB_Comp_ECT.Text = "32"
-        F.TB_Comp_BP.Text = "48"
-        F.TB_Comp_BT.Text = "0.16"
+        EnterTheBoxExample()
         Assert.Equal("520.6", F.TB_Comp_CStrength.Text)
         F.DDL_Comp_Formula.SelectedIndex = 1
         Assert.Equal("498.9", F.TB_Comp_CStrength.Text)
@@ -168,9 +173,7 @@ Public Class FrmMainTests
     Public Sub OptionsMenu_RedisplaysInTheChosenUnits()
         F.TB_Shock_A.Text = "50"
         F.TB_Shock_D.Text = "6"
-        F.TB_Comp_ECT.Text = "32"
-        F.TB_Comp_BP.Text = "48"
-        F.TB_Comp_BT.Text = "0.16"
+        EnterTheBoxExample()
 
         F.Mnu_Velocity_Ms.PerformClick()
         Assert.Equal({"1.8729", "m/s", "m/s"}, {F.TB_Shock_V.Text, F.Lbl_Shock_Unit_V.Text, F.Lbl_Drop_Unit_V.Text})
@@ -182,9 +185,7 @@ Public Class FrmMainTests
 
     <Fact>
     Public Sub OptionsMenu_KeepsTheQuantitiesThroughAUnitChange()
-        F.TB_Comp_ECT.Text = "32"
-        F.TB_Comp_BP.Text = "48"
-        F.TB_Comp_BT.Text = "0.16"
+        EnterTheBoxExample()
         F.TB_Drop_A.Text = "50"
         F.TB_Drop_DH.Text = "50"
 
@@ -203,9 +204,7 @@ Public Class FrmMainTests
         Assert.False(Press(F.TB_Comp_ECT, "5"c))
         Assert.False(Press(F.TB_Comp_ECT, "."c))
         Assert.False(Press(F.TB_Comp_ECT, ChrW(8)))
-        F.TB_Comp_ECT.Text = "32"
-        F.TB_Comp_BP.Text = "48"
-        F.TB_Comp_BT.Text = "0.16"
+        EnterTheBoxExample()
         Assert.True(Press(F.TB_Comp_BT, ChrW(13)))
         Assert.Equal("520.6", F.TB_Comp_CStrength.Text)
     End Sub
