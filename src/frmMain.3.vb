@@ -182,6 +182,7 @@ Partial Public Class frmMain
                     ' V = 2πfD ≈ 6.16 in/sec.
                     Vib_D = Vib_A / Vib_Freq ^ 2 / 0.051 / 2                      ' D in inches
                     Vib_V = PI * Vib_D * 2 * Vib_Freq                             ' Velocity (ips)
+                    CheckFinite(Vib_D, Vib_V)
                 Catch ex As Exception
                     Vib_D = 0
                     Vib_V = 0
@@ -190,6 +191,7 @@ Partial Public Class frmMain
                 Try
                     Vib_D = Vib_V / PI / Vib_Freq / 2
                     Vib_A = 0.051 * Vib_D * 2 * Vib_Freq ^ 2
+                    CheckFinite(Vib_D, Vib_A)
                 Catch ex As Exception
                     Vib_D = 0
                     Vib_A = 0
@@ -198,6 +200,7 @@ Partial Public Class frmMain
                 Try
                     Vib_A = 0.051 * Vib_D * 2 * Vib_Freq ^ 2
                     Vib_V = PI * Vib_D * 2 * Vib_Freq
+                    CheckFinite(Vib_A, Vib_V)
                 Catch ex As Exception
                     Vib_A = 0
                     Vib_V = 0
@@ -207,16 +210,18 @@ Partial Public Class frmMain
                     ' Taking f out of V = 2πfD and A = 0.051·2D·f² gives D = 0.051·V² / (2π²·A).
                     Vib_D = Vib_V ^ 2 / PI ^ 2 * 0.051 / Vib_A / 2
                     Vib_Freq = Vib_V / PI / (Vib_D * 2)
+                    CheckFinite(Vib_D, Vib_Freq)
                 Catch ex As Exception
                     Vib_D = 0
                     Vib_Freq = 0
                 End Try
             Case Is = 4
                 Try
-                    ' If A and D have opposite signs, Sqrt returns NaN rather than raising an
-                    ' exception.
+                    ' If A and D have opposite signs, Sqrt returns NaN, which CheckFinite sends
+                    ' to the Catch.
                     Vib_Freq = Sqrt(Vib_A / 0.051 / (Vib_D * 2))
                     Vib_V = PI * Vib_D * 2 * Vib_Freq
+                    CheckFinite(Vib_Freq, Vib_V)
                 Catch ex As Exception
                     Vib_Freq = 0
                     Vib_V = 0
@@ -225,6 +230,7 @@ Partial Public Class frmMain
                 Try
                     Vib_Freq = Vib_V / PI / (Vib_D * 2)
                     Vib_A = 0.051 * Vib_D * 2 * Vib_Freq ^ 2
+                    CheckFinite(Vib_Freq, Vib_A)
                 Catch ex As Exception
                     Vib_Freq = 0
                     Vib_A = 0
@@ -241,6 +247,13 @@ Partial Public Class frmMain
         Lbl_Vib_Unit_A.Text = U.Units(0).Label
         Lbl_Vib_Unit_V.Text = U.Units(1).Label
         Lbl_Vib_Unit_D.Text = U.Units(2).Label
+    End Sub
+    ' Dividing Doubles never raises, so each Try in Compute_Vib calls this to send an Infinity
+    ' or NaN result, as from a frequency of 0, to its Catch, which shows the unknowns as 0.
+    Private Sub CheckFinite(ByVal ParamArray Values() As Double)
+        For Each Value As Double In Values
+            If Double.IsNaN(Value) Or Double.IsInfinity(Value) Then Throw New ArithmeticException()
+        Next
     End Sub
     ' Compute and use to multiply magnification factor
     Private Function MFactor(ByVal MM As Integer) As Single
