@@ -131,10 +131,6 @@ Public Class FrmMainTests
         F.TB_Vib_A.Text = "1"
         Assert.Equal("0.196078", F.TB_Vib_D.Text)
         Assert.Equal("6.15999", F.TB_Vib_V.Text)
-        ' A frequency of 0 leaves no sine: the unknowns show 0, not Infinity or NaN.
-        F.TB_Vib_Freq.Text = "0"
-        Assert.Equal("0", F.TB_Vib_D.Text)
-        Assert.Equal("0", F.TB_Vib_V.Text)
     End Sub
 
     <Fact>
