@@ -124,7 +124,7 @@ Partial Class frmMain
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.Mnu_File_Exit = New System.Windows.Forms.ToolStripMenuItem
-        Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.OptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.Mnu_Acceleration = New System.Windows.Forms.ToolStripMenuItem
         Me.Mnu_Acceleration_G = New System.Windows.Forms.ToolStripMenuItem
         Me.Mnu_Acceleration_Ms2 = New System.Windows.Forms.ToolStripMenuItem
@@ -152,7 +152,7 @@ Partial Class frmMain
         Me.Mnu_Frequency_Hz = New System.Windows.Forms.ToolStripMenuItem
         Me.Mnu_Frequency_CPS = New System.Windows.Forms.ToolStripMenuItem
         Me.Mnu_Frequency_RPM = New System.Windows.Forms.ToolStripMenuItem
-        Me.HelpToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.Mnu_Help_About = New System.Windows.Forms.ToolStripMenuItem
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.Tab_ID = New LabelAngle.LabelAngle
@@ -1381,7 +1381,7 @@ Partial Class frmMain
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.HelpToolStripMenuItem, Me.HelpToolStripMenuItem1})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.OptionsToolStripMenuItem, Me.HelpToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(691, 24)
@@ -1401,12 +1401,12 @@ Partial Class frmMain
         Me.Mnu_File_Exit.Size = New System.Drawing.Size(92, 22)
         Me.Mnu_File_Exit.Text = "Exit"
         '
-        'HelpToolStripMenuItem
+        'OptionsToolStripMenuItem
         '
-        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Mnu_Acceleration, Me.Mnu_Velocity, Me.Mnu_Displacement, Me.Mnu_Force, Me.Mnu_Time, Me.Mnu_Frequency})
-        Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
-        Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(61, 20)
-        Me.HelpToolStripMenuItem.Text = "Options"
+        Me.OptionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Mnu_Acceleration, Me.Mnu_Velocity, Me.Mnu_Displacement, Me.Mnu_Force, Me.Mnu_Time, Me.Mnu_Frequency})
+        Me.OptionsToolStripMenuItem.Name = "OptionsToolStripMenuItem"
+        Me.OptionsToolStripMenuItem.Size = New System.Drawing.Size(61, 20)
+        Me.OptionsToolStripMenuItem.Text = "Options"
         '
         'Mnu_Acceleration
         '
@@ -1609,12 +1609,12 @@ Partial Class frmMain
         Me.Mnu_Frequency_RPM.Tag = "2"
         Me.Mnu_Frequency_RPM.Text = "RPM"
         '
-        'HelpToolStripMenuItem1
+        'HelpToolStripMenuItem
         '
-        Me.HelpToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Mnu_Help_About})
-        Me.HelpToolStripMenuItem1.Name = "HelpToolStripMenuItem1"
-        Me.HelpToolStripMenuItem1.Size = New System.Drawing.Size(44, 20)
-        Me.HelpToolStripMenuItem1.Text = "Help"
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Mnu_Help_About})
+        Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
+        Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
+        Me.HelpToolStripMenuItem.Text = "Help"
         '
         'Mnu_Help_About
         '

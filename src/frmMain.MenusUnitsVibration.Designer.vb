@@ -4,11 +4,11 @@ Partial Class frmMain
     Friend WithEvents TB_Drop_Vmin As System.Windows.Forms.TextBox
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Mnu_Acceleration As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Mnu_Velocity As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Mnu_Displacement As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HelpToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Mnu_Acceleration_G As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Mnu_Acceleration_Ms2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Mnu_Velocity_Insec As System.Windows.Forms.ToolStripMenuItem
