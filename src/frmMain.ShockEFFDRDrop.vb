@@ -96,11 +96,11 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub TB_Shock_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB_Shock_V.GotFocus, TB_Shock_D.GotFocus, TB_Shock_A.GotFocus
-        Dim BoxName As TextBox
+        Dim tb As TextBox
         ' This handler is wired only to TextBoxes, so the cast holds.
-        BoxName = sender
+        tb = sender
         ' Selecting all on entry makes the first keystroke replace the old value.
-        BoxName.SelectAll()
+        tb.SelectAll()
     End Sub
     Private Sub TB_Shock_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB_Shock_V.LostFocus, TB_Shock_D.LostFocus, TB_Shock_A.LostFocus
         ' Recomputing after focus leaves lets Display_Shock reformat this box, which it skips
@@ -108,15 +108,15 @@ Partial Public Class frmMain
         Compute_Shock()
     End Sub
     Private Sub TB_Shock_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TB_Shock_V.KeyPress, TB_Shock_D.KeyPress, TB_Shock_A.KeyPress
-        Dim retcode1 As Boolean
-        Dim retcode2 As Boolean
-        retcode2 = False
-        retcode1 = System.Char.IsDigit(e.KeyChar)
-        ' retcode1 starts as the digit test and GetNumber gets both flags. The key is dropped when
-        ' retcode1 ends False, and retcode2 True recomputes at once.
-        GetNumber(e.KeyChar, retcode1, retcode2)
-        If retcode1 = False Then e.Handled = True
-        If retcode2 = True Then
+        Dim IsDigit As Boolean
+        Dim IsEnter As Boolean
+        IsEnter = False
+        IsDigit = System.Char.IsDigit(e.KeyChar)
+        ' IsDigit starts as the digit test and GetNumber gets both flags. The key is dropped when
+        ' IsDigit ends False, and IsEnter True recomputes at once.
+        GetNumber(e.KeyChar, IsDigit, IsEnter)
+        If IsDigit = False Then e.Handled = True
+        If IsEnter = True Then
             Compute_Shock()
         End If
     End Sub
@@ -184,21 +184,21 @@ Partial Public Class frmMain
 
     'This section contains events that apply to both EFFDR and Free drop heights
     Private Sub TB_EFFDR_V_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB_EFFDR_V.GotFocus
-        Dim BoxName As TextBox
-        BoxName = sender
-        BoxName.SelectAll()
+        Dim tb As TextBox
+        tb = sender
+        tb.SelectAll()
     End Sub
     Private Sub TB_EFFDR_V_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB_EFFDR_V.LostFocus
         Compute_EFFDR()
     End Sub
     Private Sub TB_EFFDR_V_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TB_EFFDR_V.KeyPress
-        Dim retcode1 As Boolean
-        Dim retcode2 As Boolean
-        retcode2 = False
-        retcode1 = System.Char.IsDigit(e.KeyChar)
-        GetNumber(e.KeyChar, retcode1, retcode2)
-        If retcode1 = False Then e.Handled = True
-        If retcode2 = True Then Compute_EFFDR()
+        Dim IsDigit As Boolean
+        Dim IsEnter As Boolean
+        IsEnter = False
+        IsDigit = System.Char.IsDigit(e.KeyChar)
+        GetNumber(e.KeyChar, IsDigit, IsEnter)
+        If IsDigit = False Then e.Handled = True
+        If IsEnter = True Then Compute_EFFDR()
     End Sub
     Private Sub TB_EFFDR_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB_EFFDR_V.TextChanged
         Compute_EFFDR()
@@ -267,21 +267,21 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub TB_Drop_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB_Drop_DH.GotFocus, TB_Drop_D.GotFocus, TB_Drop_A.GotFocus
-        Dim BoxName As TextBox
-        BoxName = sender
-        BoxName.SelectAll()
+        Dim tb As TextBox
+        tb = sender
+        tb.SelectAll()
     End Sub
     Private Sub TB_Drop_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB_Drop_DH.LostFocus, TB_Drop_D.LostFocus, TB_Drop_A.LostFocus
         Compute_Drop()
     End Sub
     Private Sub TB_Drop_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TB_Drop_DH.KeyPress, TB_Drop_D.KeyPress, TB_Drop_A.KeyPress
-        Dim retcode1 As Boolean
-        Dim retcode2 As Boolean
-        retcode2 = False
-        retcode1 = System.Char.IsDigit(e.KeyChar)
-        GetNumber(e.KeyChar, retcode1, retcode2)
-        If retcode1 = False Then e.Handled = True
-        If retcode2 = True Then Compute_Drop()
+        Dim IsDigit As Boolean
+        Dim IsEnter As Boolean
+        IsEnter = False
+        IsDigit = System.Char.IsDigit(e.KeyChar)
+        GetNumber(e.KeyChar, IsDigit, IsEnter)
+        If IsDigit = False Then e.Handled = True
+        If IsEnter = True Then Compute_Drop()
     End Sub
     Private Sub TB_Drop_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB_Drop_DH.TextChanged, TB_Drop_D.TextChanged, TB_Drop_A.TextChanged
         Compute_Drop()
