@@ -387,10 +387,10 @@ Partial Public Class frmMain
             Case Is = "-"c, Is = "."c, Is = "0"c, Is = "1"c, Is = "2"c, Is = "3"c, Is = "4"c, Is = "5"c, Is = "6"c, Is = "7"c, Is = "8"c, Is = "9"c
                 KeyDigit = True
             ' Enter is not marked as a digit, so the caller swallows the key and recomputes.
-            Case Is = Chr(13)
+            Case Is = ControlChars.Cr
                 KeyEnter = True
             ' Backspace counts as a digit so that deleting is not blocked.
-            Case Is = Chr(8)
+            Case Is = ControlChars.Back
                 KeyDigit = True
         End Select
     End Sub
