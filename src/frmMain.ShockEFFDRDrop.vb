@@ -124,7 +124,7 @@ Partial Public Class frmMain
         Compute_Shock()
     End Sub
 
-    Private Sub Waveform_Square_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Waveform_HalfSine.CheckedChanged, Waveform_Square.CheckedChanged, Waveform_Sawtooth.CheckedChanged
+    Private Sub Waveform_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Waveform_HalfSine.CheckedChanged, Waveform_Square.CheckedChanged, Waveform_Sawtooth.CheckedChanged
         Compute_Shock()
     End Sub
 
