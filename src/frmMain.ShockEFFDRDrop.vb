@@ -228,7 +228,7 @@ Partial Public Class frmMain
         EFFDR_HtMax = (EFFDR_DeltaV / 2) ^ 2 / 772.176          'At max Efficiency the Drop Height = DeltaV^2/4g
         ' Efficiency e scales the rebound, so DeltaV = impact velocity x (1 + e). A higher e needs
         ' a lower drop height.
-        EffDR_HtLo = (EFFDR_DeltaV / (1 + EFLoLimit)) ^ 2 / 772.176  'Drop height that would allow a Lo velocity change
+        EFFDR_HtLo = (EFFDR_DeltaV / (1 + EFLoLimit)) ^ 2 / 772.176  'Drop height that would allow a Lo velocity change
         EFFDR_HtHi = (EFFDR_DeltaV / (1 + EFHiLimit)) ^ 2 / 772.176  'Drop height that would allow a Hi velocity change
         Display_EFFDR(False) 'Display everything that doesn't have focus
 
@@ -238,7 +238,7 @@ Partial Public Class frmMain
         If Not TB_EFFDR_V.Focused Or ForceAll Then TB_EFFDR_V.Text = Format(EFFDR_DeltaV * U.Units(1).Constant, "0.####") 'Place values in the screen boxes and convert from default units to the selected units
         ' The height boxes are output only, so they are always rewritten with no focus check.
         TB_EFFDR_HtMin.Text = Format(EFFDR_HtMin * U.Units(2).Constant, "0.####")
-        TB_EFFDR_HtLo.Text = Format(EffDR_HtLo * U.Units(2).Constant, "0.####")
+        TB_EFFDR_HtLo.Text = Format(EFFDR_HtLo * U.Units(2).Constant, "0.####")
         TB_EFFDR_HtHi.Text = Format(EFFDR_HtHi * U.Units(2).Constant, "0.####")
         TB_EFFDR_HtMax.Text = Format(EFFDR_HtMax * U.Units(2).Constant, "0.####")
         Lbl_EFFDR_Unit_V.Text = U.Units(1).Label

@@ -87,12 +87,7 @@ Partial Public Class frmMain
     'Output Variables
     Private EFFDR_HtMin As Double
     Private EFFDR_HtMax As Double
-    ''' <summary>
-    ''' Visual Basic names are not case-sensitive, so EffDR_HtLo and EFFDR_HtLo are the same field.
-    ''' Any spelling binds here, and adding a second field whose name differs only in case will not
-    ''' compile.
-    ''' </summary>
-    Private EffDR_HtLo As Double
+    Private EFFDR_HtLo As Double
     Private EFFDR_HtHi As Double
 
     'Drop
