@@ -256,11 +256,11 @@ Partial Public Class frmMain
         Next
     End Sub
     ' Compute and use to multiply magnification factor
-    Private Function MFactor(ByVal MM As Integer) As Single
+    Private Function MFactor(ByVal AmplitudeForm As Integer) As Single
         ' This is the factor for the chosen amplitude form of a sine: 2 for peak-to-peak, 0.707
         ' (about 1/√2) for RMS and 0.637 (about 2/π) for average. Any other index, including -1
         ' for no selection, returns 0, which the input division turns into Infinity or NaN.
-        Select Case MM
+        Select Case AmplitudeForm
             Case Is = 0
                 MFactor = 1
             Case Is = 1
