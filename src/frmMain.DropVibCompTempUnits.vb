@@ -362,9 +362,9 @@ Partial Public Class frmMain
         ' Empty or unparseable text leaves Temp_In at 0. Unlike Val, this parse follows the
         ' current culture's decimal separator.
         Single.TryParse(TB_Temp_In.Text, Temp_In)
-        ' Temp_Out holds an intermediate value, and TempConv_Out turns it into the displayed
+        ' Temp_Celsius holds the temperature in °C, and TempConv_Out turns it into the displayed
         ' result.
-        Temp_Out = U.TempConv_In(Temp_In)
+        Temp_Celsius = U.TempConv_In(Temp_In)
 
         Display_Temperature(False)
     End Sub
@@ -372,7 +372,7 @@ Partial Public Class frmMain
         If Not TB_Temp_In.Focused Or ForceAll Then U.SetUnit(6, DDL_Temp_Unit_In.SelectedIndex)
         ' The last SetUnit wins, so the output unit is the one in effect for TempConv_Out.
         U.SetUnit(6, DDL_Temp_Unit_Out.SelectedIndex)
-        TB_Temp_Out.Text = Format(U.TempConv_Out(Temp_Out), "0.####")
+        TB_Temp_Out.Text = Format(U.TempConv_Out(Temp_Celsius), "0.####")
     End Sub
 
     '=========================================================================

@@ -129,5 +129,5 @@ Partial Public Class frmMain
     ''' Temperatures are Single rather than Double like every other quantity here. They hold only
     ''' about seven significant digits, so storing a Double result in them rounds it.
     ''' </summary>
-    Private Temp_Out As Single
+    Private Temp_Celsius As Single
 End Class
